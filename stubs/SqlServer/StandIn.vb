@@ -127,7 +127,7 @@ Public Module StandIn
                 End If
                 Return ToArray(reply)
             End If
-            request.ReadBytes(6)
+            request.ReadBytes(6) ' FFFF, procedure ID 10 (sp_executesql), option flags
             Dim sql As String = Nothing
             Dim parameters As New Dictionary(Of String, Object)
             Dim index As Integer = 0

@@ -7,6 +7,8 @@ Public Module StandIn
 
     Private Const PacketSize As Integer = 4096
 
+    Private Const ServerName As String = "SQL Server stand-in"
+
     Private ReadOnly Database As New SqliteConnection("Data Source=:memory:")
 
     ' Collation of ENVCHANGE and of every string column: LCID 0x0409, case-insensitive.
@@ -105,11 +107,10 @@ Public Module StandIn
         reply.Write(New Byte() {&HE3, 8, 0, 7, 5})
         reply.Write(Collation)
         reply.Write(CByte(0))
-        Dim name = "SQL Server stand-in"
         reply.Write(CByte(&HAD))
-        reply.Write(CUShort(1 + 4 + 1 + name.Length * 2 + 4))
+        reply.Write(CUShort(1 + 4 + 1 + ServerName.Length * 2 + 4))
         reply.Write(New Byte() {1, &H74, 0, 0, 4})
-        WriteText(reply, name, 1)
+        WriteText(reply, ServerName, 1)
         reply.Write(New Byte() {15, 0, 7, &HD0})
         WriteDone(reply, &HFD, 0, 0, 0)
         Return ToArray(reply)
@@ -295,14 +296,13 @@ Public Module StandIn
     End Function
 
     Private Sub WriteError(reply As BinaryWriter, message As String)
-        Dim server = "SQL Server stand-in"
         reply.Write(CByte(&HAA))
-        reply.Write(CUShort(4 + 1 + 1 + 2 + message.Length * 2 + 1 + server.Length * 2 + 1 + 4))
+        reply.Write(CUShort(4 + 1 + 1 + 2 + message.Length * 2 + 1 + ServerName.Length * 2 + 1 + 4))
         reply.Write(50000)
         reply.Write(CByte(1))
         reply.Write(CByte(16))
         WriteText(reply, message, 2)
-        WriteText(reply, server, 1)
+        WriteText(reply, ServerName, 1)
         reply.Write(CByte(0))
         reply.Write(0)
         WriteDone(reply, &HFD, 2, 0, 0)

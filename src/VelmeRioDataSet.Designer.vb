@@ -21,7 +21,7 @@ Partial Public Class VelmeRioDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public ReadOnly Property VelmeRioTBL() As VelmeRioTBLDataTable
         Get
-            Return Me.tableVelmeRioTBL
+            Return CType(MyBase.Tables("VelmeRioTBL"),VelmeRioTBLDataTable)
         End Get
     End Property
     

@@ -149,6 +149,11 @@ Public Class VelmeRioTBLTableAdapterTests
         Dim saved = Find(name)
         Assert.Equal("Added", CStr(saved.Rows.Find(added("TutorID"))("AppGroup")))
         Assert.Equal({"Added", "Changed"}, saved.Select("", "AppGroup").Select(Function(app) CStr(app("AppGroup"))))
+
+        Dim copy = CType(data.Copy(), VelmeRioDataSet)
+        copy.VelmeRioTBL.Rows.Find(added("TutorID"))("AppGroup") = "Copied"
+        Assert.Equal(1, adapter.Update(copy))
+        Assert.Equal("Copied", CStr(Find(name).Rows.Find(added("TutorID"))("AppGroup")))
     End Sub
 
     <Fact>

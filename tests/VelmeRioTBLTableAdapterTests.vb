@@ -71,6 +71,10 @@ Public Class VelmeRioTBLTableAdapterTests
         Dim apps As New VelmeRioDataSet.VelmeRioTBLDataTable()
         Assert.Equal(2, adapter.FillByAppName(apps, name))
         Assert.All(apps.Rows.Cast(Of DataRow), Sub(app) Assert.Equal(name, CStr(app("AppName"))))
+
+        Dim accented = "Éditeur " & NewName()
+        AddApp(accented)
+        Assert.Equal(1, adapter.FillByAppName(apps, accented.ToLowerInvariant()))
     End Sub
 
     <Fact>

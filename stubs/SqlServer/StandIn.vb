@@ -34,6 +34,8 @@ Public Module StandIn
     ''' <summary>Runs the schema files in a new in-memory database, then serves TDS on localhost:port in the background.</summary>
     Public Sub Start(port As Integer, schemaFiles As String())
         Database.Open()
+        ' NOCASE (see Translate) ignores the case of every letter, not only of ASCII ones, as SQL Server does.
+        Database.CreateCollation("NOCASE", Function(x, y) String.Compare(x, y, CultureInfo.InvariantCulture, CompareOptions.IgnoreCase))
         For Each schemaFile In schemaFiles
             For Each statement In Statements(File.ReadAllText(schemaFile))
                 Using command As New SqliteCommand(Translate(statement), Database)

@@ -8,14 +8,11 @@
 Partial Public Class VelmeRioDataSet
     Inherits Global.System.Data.DataSet
     
-    Private tableVelmeRioTBL As VelmeRioTBLDataTable
-    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
         Me.DataSetName = "VelmeRioDataSet"
-        Me.tableVelmeRioTBL = New VelmeRioTBLDataTable()
-        MyBase.Tables.Add(Me.tableVelmeRioTBL)
+        MyBase.Tables.Add(New VelmeRioTBLDataTable())
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
